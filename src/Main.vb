@@ -16,10 +16,10 @@ Public Class Main
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Sams Dosh Manager V" & Application.ProductVersion
         Period(0) = 52 'If Weekly, x2 for FFnight,x4 for 4weeks,x4.33 for Months
-        Period(1) = 26 'x3 for Quarter, x6 for 6Months
-        Period(2) = 13 'x12 for Year
+        Period(1) = 26 'x13 for Quarter, x26 for 6Months
+        Period(2) = 13 'x52 for Year
         Period(3) = 12
-        Period(4) = 3
+        Period(4) = 4
         Period(5) = 2
         Period(6) = 1
         FileLoad()
@@ -240,7 +240,7 @@ Public Class Main
     ''' TextBox5 and TextBox10 are written by Calculate, so they stay off this list; adding them
     ''' would make Calculate run again from inside itself.
     ''' </summary>
-    Private Sub TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged, TextBox2.TextChanged, TextBox3.TextChanged, TextBox4.TextChanged, TextBox7.TextChanged, TextBox9.TextChanged, TextBox6.TextChanged
+    Private Sub TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged, TextBox2.TextChanged, TextBox3.TextChanged, TextBox4.TextChanged, TextBox7.TextChanged, TextBox8.TextChanged, TextBox9.TextChanged, TextBox6.TextChanged
         Calculate()
     End Sub
 
