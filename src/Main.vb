@@ -5,12 +5,15 @@ Public Class Main
     Public Period(7) As Integer
     Public CalcOK As Boolean = False
 
+    ' False when Stuff.dosh is there but could not be read.
+    Private FileRead As Boolean = True
+
     ''' <summary>
-    ''' The file is rewritten on every close, so after a failed load the defaults are what gets
-    ''' written out.
+    ''' The file is rewritten on every close, unless it is there but could not be read: then it is
+    ''' left as it is.
     ''' </summary>
     Private Sub Main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        FileSave()
+        If FileRead Then FileSave()
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -56,6 +59,10 @@ Public Class Main
                 ' FileSave ends every array line with a comma, so Split returns one extra empty
                 ' part that is never read.
                 Dim Part As String() = Split(Lines(I), ",")
+                ' FileSave keeps a comma inside a value as %2C and a % as %25.
+                For p As Integer = 0 To Part.Length - 1
+                    Part(p) = Replace(Replace(Part(p), "%2C", ","), "%25", "%")
+                Next
                 If I = 0 Then
                     TextBox6.Text = Part(0)
                 ElseIf I = 1 Then
@@ -89,7 +96,12 @@ Public Class Main
                 End If
             Next
         Catch ex As Exception
-            MsgBox("Welcome to Sam's Dosh Manager!" & Environment.NewLine & "Enter all of your Financial stuff to find out if you are gaining or loosing money!" & Environment.NewLine & "This program does not even use the internet, so anything you enter into it will stay safe." & Environment.NewLine & "Sam's Dosh Manager makes a file called 'Stuff.dosh' wherever the exe is located." & Environment.NewLine & "This is where your details are kept.")
+            If IO.File.Exists(Application.StartupPath & "\Stuff.dosh") Then
+                FileRead = False
+                MsgBox("Stuff.dosh could not be read, so it will be left as it is: " & ex.Message)
+            Else
+                MsgBox("Welcome to Sam's Dosh Manager!" & Environment.NewLine & "Enter all of your Financial stuff to find out if you are gaining or loosing money!" & Environment.NewLine & "This program does not even use the internet, so anything you enter into it will stay safe." & Environment.NewLine & "Sam's Dosh Manager makes a file called 'Stuff.dosh' wherever the exe is located." & Environment.NewLine & "This is where your details are kept.")
+            End If
             ' The arrays hold text, so each 0 is stored as "0".
             For I As Integer = 0 To 8
                 Jobs(0, I) = 0
@@ -146,35 +158,35 @@ Public Class Main
     ''' </summary>
     Public Sub FileSave()
         Dim Text As String
-        Text = TextBox6.Text & Environment.NewLine
+        Text = Field(TextBox6.Text) & Environment.NewLine
         For I As Integer = 0 To 1
             For O As Integer = 0 To 8
-                Text = Text & Jobs(I, O) & ","
+                Text = Text & Field(Jobs(I, O)) & ","
             Next
             Text = Text & Environment.NewLine
         Next
         For I As Integer = 0 To 8
-            Text = Text & Bens(I) & ","
+            Text = Text & Field(Bens(I)) & ","
         Next
         Text = Text & Environment.NewLine
 
         For I As Integer = 0 To 24
-            Text = Text & OtherIns(I) & ","
+            Text = Text & Field(OtherIns(I)) & ","
         Next
         Text = Text & Environment.NewLine
 
         For I As Integer = 0 To 18
-            Text = Text & Bill(I) & ","
+            Text = Text & Field(Bill(I)) & ","
         Next
         Text = Text & Environment.NewLine
 
         For I As Integer = 0 To 8
-            Text = Text & Cars(I) & ","
+            Text = Text & Field(Cars(I)) & ","
         Next
         Text = Text & Environment.NewLine
 
         For I As Integer = 0 To 24
-            Text = Text & OtherOuts(I) & ","
+            Text = Text & Field(OtherOuts(I)) & ","
         Next
 
         ' File.Create replaces any existing file, so each save has to rebuild the whole file.
@@ -187,6 +199,11 @@ Public Class Main
         myStreamWriter.Close()
         myFileStream.Close()
     End Sub
+
+    ''' <summary>A comma inside a value is kept as %2C, and a % as %25, so that it can't split its line.</summary>
+    Private Function Field(ByVal Value As String) As String
+        Return Replace(Replace(Value, "%", "%25"), ",", "%2C")
+    End Function
 
     Public Sub Calculate()
         ' Both controls return to fixed start points first, so the centring offsets below never
