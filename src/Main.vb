@@ -16,7 +16,7 @@ Public Class Main
         If FileRead Then FileSave()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Sams Dosh Manager V" & Application.ProductVersion
         Period(0) = 52 'If Weekly, x2 for FFnight,x4 for 4weeks,x4.33 for Months
         Period(1) = 26 'x13 for Quarter, x26 for 6Months
