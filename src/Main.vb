@@ -37,7 +37,7 @@ Public Class Main
         ' CalcOK is set only after the main boxes have been filled.
         CalcOK = True
         ' Setting the index fires SelectedIndexChanged, which runs the first full calculation.
-        ' Before this the index is -1, no branch sets Wage, and it stays 0.
+        ' Before this the index is -1, no branch sets Difference, and it stays 0.
         ComboBox1.SelectedIndex = 0
     End Sub
 
@@ -214,32 +214,32 @@ Public Class Main
         ' format drops a leading zero, so 0.5 shows as ".50".
         TextBox5.Text = (Val(TextBox1.Text) + Val(TextBox2.Text) + Val(TextBox3.Text) + Val(TextBox4.Text)).ToString("#.00")
         TextBox10.Text = (Val(TextBox6.Text) + Val(TextBox7.Text) + Val(TextBox8.Text) + Val(TextBox9.Text)).ToString("#.00")
-        Dim Wage As Double
+        Dim Difference As Double
         If ComboBox1.SelectedIndex = 0 Then
             ' The difference uses the rounded totals read back from TextBox5 and TextBox10.
-            Wage = (Val(TextBox5.Text) - Val(TextBox10.Text))
+            Difference = (Val(TextBox5.Text) - Val(TextBox10.Text))
         ElseIf ComboBox1.SelectedIndex = 1 Then
-            Wage = (Val(TextBox5.Text) - Val(TextBox10.Text)) * 2
+            Difference = (Val(TextBox5.Text) - Val(TextBox10.Text)) * 2
         ElseIf ComboBox1.SelectedIndex = 2 Then
-            Wage = (Val(TextBox5.Text) - Val(TextBox10.Text)) * 4
+            Difference = (Val(TextBox5.Text) - Val(TextBox10.Text)) * 4
         ElseIf ComboBox1.SelectedIndex = 3 Then
             ' 4.333... is 52 / 12, the average number of weeks per month. For example, a £10
             ' weekly gain shows as £43.33 per month.
-            Wage = (Val(TextBox5.Text) - Val(TextBox10.Text)) * 4.333333333333333
+            Difference = (Val(TextBox5.Text) - Val(TextBox10.Text)) * 4.333333333333333
         ElseIf ComboBox1.SelectedIndex = 4 Then
-            Wage = (Val(TextBox5.Text) - Val(TextBox10.Text)) * 13
+            Difference = (Val(TextBox5.Text) - Val(TextBox10.Text)) * 13
         ElseIf ComboBox1.SelectedIndex = 5 Then
-            Wage = (Val(TextBox5.Text) - Val(TextBox10.Text)) * 26
+            Difference = (Val(TextBox5.Text) - Val(TextBox10.Text)) * 26
         ElseIf ComboBox1.SelectedIndex = 6 Then
-            Wage = (Val(TextBox5.Text) - Val(TextBox10.Text)) * 52
+            Difference = (Val(TextBox5.Text) - Val(TextBox10.Text)) * 52
         End If
-        If Wage < 0 Then
+        If Difference < 0 Then
             ' This makes a loss positive, because the wording already carries the sign. For
             ' example, -15 becomes 15.
-            Wage = Wage - (Wage * 2)
-            Label1.Text = "You are Loosing £" & Wage.ToString("#.00") & " per"
+            Difference = Difference - (Difference * 2)
+            Label1.Text = "You are Loosing £" & Difference.ToString("#.00") & " per"
         Else
-            Label1.Text = "You are Gaining £" & Wage.ToString("#.00") & " per"
+            Label1.Text = "You are Gaining £" & Difference.ToString("#.00") & " per"
         End If
         ' Label1 auto-sizes from a designed width of 198, so the label shifts left and ComboBox1
         ' shifts right by half the extra width, keeping the pair centred. For example, a width of
